@@ -47,7 +47,7 @@ Public Class Alnotra
             源文本.Text = IO.File.ReadAllText("正则表达式测试.txt", System.Text.Encoding.Default)
         Else
             ' On a first run this creates an empty sample file in the current directory.
-            IO.File.Open("正则表达式测试.txt", IO.FileMode.Create)
+            IO.File.Open("正则表达式测试.txt", IO.FileMode.Create).Close()
         End If
         正则表达式.Text = "(?<=\s|[~!@#$%^&*()_+`\-={}|[\]\\:"";'<>?,./])Dalbevan\d{0,}(?=\s|[~!@#$%^&*()_+`\-={}|[\]\\:"";'<>?,./])"
     End Sub

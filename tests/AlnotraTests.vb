@@ -49,6 +49,7 @@ Public Class AlnotraTests
     Public Sub 没有样本文件时创建空文件()
         Using 窗体 = 启动(Nothing)
             Assert.Equal(0, New IO.FileInfo("正则表达式测试.txt").Length)
+            IO.File.WriteAllText("正则表达式测试.txt", "")
             Assert.Equal("", 窗体.源文本.Text)
         End Using
     End Sub
